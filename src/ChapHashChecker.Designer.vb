@@ -140,7 +140,6 @@ Partial Class ChapHashChecker
         Me.numID.Name = "numID"
         Me.numID.Size = New System.Drawing.Size(69, 22)
         Me.numID.TabIndex = 0
-        Me.numID.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'numByte
         '
@@ -151,7 +150,6 @@ Partial Class ChapHashChecker
         Me.numByte.ReadOnly = True
         Me.numByte.Size = New System.Drawing.Size(69, 22)
         Me.numByte.TabIndex = 2
-        Me.numByte.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label7
         '
