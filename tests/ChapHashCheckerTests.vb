@@ -75,6 +75,8 @@ Public Class ChapHashCheckerTests
                 FocusOn(form.txtPassword)
                 Assert.Equal(1, warnings)
                 Assert.Equal(255D, form.numID.Value)
+                ' The handler put focus back in the hex box: valid text keeps closing the form
+                ' from raising a second warning after the timer is gone.
                 form.txtID_HEX.Text = "ff"
             End Using
         End Using
