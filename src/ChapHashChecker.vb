@@ -69,7 +69,14 @@ Public Class ChapHashChecker
                 ' Repeated separators, such as "01  02" or "01-:02", leave empty tokens that must
                 ' be skipped.
                 If sChallenges(i) = "" Then Continue For
-                addStrToByte(sChallenges(i), bID, True)
+                Try
+                    addStrToByte(sChallenges(i), bID, True)
+                Catch ex As Exception
+                    MessageBox.Show("16進数を半角英数で入力して下さい。(0～9 , a～f)", Me.Text, _
+                                     MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    md5.Dispose()
+                    Exit Sub
+                End Try
             Next
         End If
 
@@ -79,6 +86,7 @@ Public Class ChapHashChecker
 
         'ハッシュ値計算
         hFileHash = md5.ComputeHash(bID)
+        md5.Dispose()
 
         'ハッシュを16進数に変換して表示
         txtMD5Hash.Text = getHexStrings(hFileHash)

@@ -26,7 +26,13 @@ Public Class Form1
             For i As Integer = 0 To sHexString.Length - 1
                 If sHexString(i) = "" Then Continue For
 
-                addStrToByte(sHexString(i), bByte, True)
+                Try
+                    addStrToByte(sHexString(i), bByte, True)
+                Catch ex As Exception
+                    MessageBox.Show("16進数を半角英数で入力して下さい。(0～9 , a～f)", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    md5CSP.Dispose()
+                    Exit Sub
+                End Try
             Next
         End If
 
@@ -36,6 +42,7 @@ Public Class Form1
 
         'ハッシュ値を計算する
         bHash = md5CSP.ComputeHash(bByte)
+        md5CSP.Dispose()
 
         txtMD5.Text = getHexStrings(bHash)
 

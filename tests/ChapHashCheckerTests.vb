@@ -23,6 +23,25 @@ Public Class ChapHashCheckerTests
         form.cmdMake.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Runs the action while a timer closes each warning box it opens, and gives their count. The
+    ''' warning box is modal: the timer ticks inside its loop.
+    ''' </summary>
+    Private Shared Function CountWarnings(ByVal form As Form, ByVal action As Action) As Integer
+        Dim warnings As Integer = 0
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
+                                            warnings += 1
+                                            box.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            action()
+        End Using
+        Return warnings
+    End Function
+
     <Fact>
     Public Sub MakeJoinsIdPasswordAndChallengeAndHashesThem()
         Using form As ChapHashChecker = ShowForm()
@@ -39,6 +58,10 @@ Public Class ChapHashCheckerTests
             Make(form, 0, "", "f--abc::1__10  7- :2")
             Assert.Equal("00-0f-bc-01-10-07-02", form.txtMargedHex.Text)
             Assert.Equal(7D, form.numByte.Value)
+
+            ' A token that is not hex warns and leaves the last result in place.
+            Assert.Equal(1, CountWarnings(form, Sub() Make(form, 0, "", "01-zz")))
+            Assert.Equal("00-0f-bc-01-10-07-02", form.txtMargedHex.Text)
         End Using
     End Sub
 
@@ -60,25 +83,13 @@ Public Class ChapHashCheckerTests
             FocusOn(form.txtPassword)
             Assert.Equal(255D, form.numID.Value)
 
-            ' The warning box is modal: a timer that ticks inside its loop closes it.
-            Dim warnings As Integer = 0
-            Using closer As New Timer With {.Interval = 200}
-                AddHandler closer.Tick, Sub()
-                                            For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
-                                                warnings += 1
-                                                box.Close()
-                                            Next
-                                        End Sub
-                closer.Start()
-                FocusOn(form.txtID_HEX)
-                form.txtID_HEX.Text = "zz"
-                FocusOn(form.txtPassword)
-                Assert.Equal(1, warnings)
-                Assert.Equal(255D, form.numID.Value)
-                ' The handler put focus back in the hex box: valid text keeps closing the form
-                ' from raising a second warning after the timer is gone.
-                form.txtID_HEX.Text = "ff"
-            End Using
+            FocusOn(form.txtID_HEX)
+            form.txtID_HEX.Text = "zz"
+            Assert.Equal(1, CountWarnings(form, Sub() FocusOn(form.txtPassword)))
+            Assert.Equal(255D, form.numID.Value)
+            ' The handler put focus back in the hex box: valid text keeps closing the form from
+            ' raising a second warning after the timer is gone.
+            form.txtID_HEX.Text = "ff"
         End Using
     End Sub
 
