@@ -35,8 +35,6 @@ Public Class ChapHashChecker
 
         'MD5ハッシュクラス
         Dim md5 As New System.Security.Cryptography.MD5CryptoServiceProvider()
-        'パスワードを設定されたエンコード方式でバイト列にする
-        Dim bPass() As Byte = System.Text.Encoding.ASCII.GetBytes(txtPassword.Text.Replace(" ", ""))
 
         'IDバイト列
         Dim bID() As Byte

@@ -12,7 +12,6 @@ Public Class Form1
 
         Dim md5CSP As New System.Security.Cryptography.MD5CryptoServiceProvider()
 
-        Dim bPass() As Byte = Encoding.ASCII.GetBytes(Me.txtOriginal.Text.Replace(" ", ""))
         Dim bHash() As Byte
 
         ' addIntToByte only creates a new array, so the ID must be the first part appended.
