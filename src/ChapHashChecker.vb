@@ -36,24 +36,24 @@ Public Class ChapHashChecker
         'MD5ハッシュクラス
         Dim md5 As New System.Security.Cryptography.MD5CryptoServiceProvider()
 
-        'IDバイト列
-        Dim bID() As Byte
+        'ID・パスワード・チャレンジを結合するバイト列
+        Dim bByte() As Byte
 
         'チャレンジの16進数バイト列
         Dim sChallenge As String
         Dim sChallenges() As String
-        Dim hFileHash() As Byte
+        Dim bHash() As Byte
 
         'IDをバイト列に
         If chkID.Checked = True Then
             ' Bytes are appended in a fixed order (ID, then password, then challenge), and that
             ' order decides the MD5 result.
-            addIntToByte(System.Convert.ToInt32(numID.Value), bID)
+            addIntToByte(System.Convert.ToInt32(numID.Value), bByte)
         End If
 
         'パスワードをバイト列に
         If chkPassword.Checked = True Then
-            addStrToByte(txtPassword.Text, bID)
+            addStrToByte(txtPassword.Text, bByte)
         End If
 
         '16進数半角スペース区切りされたチャレンジデータからバイト列に
@@ -68,7 +68,7 @@ Public Class ChapHashChecker
                 ' be skipped.
                 If sChallenges(i) = "" Then Continue For
                 Try
-                    addStrToByte(sChallenges(i), bID, True)
+                    addStrToByte(sChallenges(i), bByte, True)
                 Catch ex As Exception
                     MessageBox.Show("16進数を半角英数で入力して下さい。(0～9 , a～f)", Me.Text, _
                                      MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -79,15 +79,15 @@ Public Class ChapHashChecker
         End If
 
         '結合された16進数をテキストボックスに反映
-        numByte.Value = bID.Length
-        txtMargedHex.Text = getHexStrings(bID)
+        numByte.Value = bByte.Length
+        txtMargedHex.Text = getHexStrings(bByte)
 
         'ハッシュ値計算
-        hFileHash = md5.ComputeHash(bID)
+        bHash = md5.ComputeHash(bByte)
         md5.Dispose()
 
         'ハッシュを16進数に変換して表示
-        txtMD5Hash.Text = getHexStrings(hFileHash)
+        txtMD5Hash.Text = getHexStrings(bHash)
 
     End Sub
 
@@ -134,7 +134,7 @@ Public Class ChapHashChecker
         If iInt < 0 Or iInt > 255 Then Exit Sub
         Dim iLenByte
 
-        ' In cmdMake bID is always Nothing here, because the ID is the first item appended.
+        ' In cmdMake bByte is always Nothing here, because the ID is the first item appended.
         If bByte Is Nothing Then
             ReDim bByte(0)
             iLenByte = 0
